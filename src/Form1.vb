@@ -1775,8 +1775,8 @@ Public Class Form1
             For j = 1 To Int(100 / Len(namstat(i)))
                 nam = nam & namstat(i)
             Next j
-            ' The closing " -- " is 4 characters, and the wrap formula in Timer1_Tick adds exactly
-            ' 4 for it, so both must change together.
+            ' The closing " -- " is 4 characters, and the wrap formula in Timer1_Tick adds 4 for it
+            ' (plus 1 for the next window), so both must change together.
             namstat(i) = namstat(i) & nam & " -- "
         Next i
         ' Rnd is in [0, 1), so Int(Rnd() * pocstat) + 1 lies in 1 to pocstat. For example, 0.5
@@ -2277,17 +2277,17 @@ Public Class Form1
         posun = posun + 1
         ' When the window would run past the end of the text, posun jumps back by whole copies of
         ' one station unit. The label keeps the same characters, so the name seems to scroll
-        ' without end. The new start is always at least 5 and lands inside the text only while
+        ' without end. The new start is always at least 6 and lands inside the text only while
         ' disk stays at or below the 100 used to build the copies in Form1_Load.
         If posun + disk > Len(namstat(acstat)) Then
             Dim por As Integer = Int(disk / lennam(acstat))
             ' Worked example for " -- (6) Radio 7 - Deutschland". Here lennam is 29, and the text
-            ' is 4 copies plus " -- ", 120 characters. The last window that fits starts at 90, so
-            ' the next tick gives 91, and 91 + 30 > 120. Then por = Int(30 / 29) = 1 and posun = 1
-            ' * 29 + 29 - 30 + 4 = 32. Position 32 lies 58 = 2 * 29 before 90, so window 32 shows
-            ' the same 30 characters as window 90, and the next tick goes on at 33. The +4 is the
-            ' length of the closing " -- " added in Form1_Load.
-            posun = por * lennam(acstat) + lennam(acstat) - disk + 4
+            ' is 4 copies plus " -- ", 120 characters. The last window shown starts at 90, so the
+            ' next tick gives 91, and 91 + 30 > 120. Then por = Int(30 / 29) = 1 and posun = 1 * 29
+            ' + 29 - 30 + 5 = 33. Position 33 lies 58 = 2 * 29 before 91, so window 33 shows the
+            ' same 30 characters as window 91, and the name moves on by one character. The +5 is
+            ' the length of the closing " -- " added in Form1_Load, plus 1 for the next window.
+            posun = por * lennam(acstat) + lennam(acstat) - disk + 5
         End If
         Dim dt As Integer
         Dim den As String
