@@ -1,6 +1,3 @@
-Option Strict On
-Option Explicit On
-
 Namespace My.Resources
 
     '''<summary>
@@ -13,8 +10,6 @@ Namespace My.Resources
     Friend Module Resources
 
         Private resourceMan As Global.System.Resources.ResourceManager
-
-        Private resourceCulture As Global.System.Globalization.CultureInfo
 
         '''<summary>
         '''  Returns the cached ResourceManager instance used by this class.
@@ -31,25 +26,11 @@ Namespace My.Resources
         End Property
 
         '''<summary>
-        '''  Overrides the current thread's CurrentUICulture property for all
-        '''  resource lookups using this strongly typed resource class.
-        '''</summary>
-        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Friend Property Culture() As Global.System.Globalization.CultureInfo
-            Get
-                Return resourceCulture
-            End Get
-            Set
-                resourceCulture = value
-            End Set
-        End Property
-
-        '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
         Friend ReadOnly Property DRP_LONG() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRP_LONG", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRP_LONG")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -59,7 +40,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRP_SHORT() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRP_SHORT", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRP_SHORT")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -69,7 +50,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRPBackround00() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRPBackround00", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRPBackround00")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -79,7 +60,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRPButton01() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRPButton01", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRPButton01")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -89,7 +70,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRPButton02() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRPButton02", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRPButton02")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -99,7 +80,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRPButton03() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRPButton03", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRPButton03")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -109,7 +90,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRPButton04() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRPButton04", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRPButton04")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -119,7 +100,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRPButton05() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRPButton05", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRPButton05")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -129,7 +110,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRPButton06() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRPButton06", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRPButton06")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -139,7 +120,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRPButton07() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRPButton07", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRPButton07")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -149,7 +130,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRPButton08() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRPButton08", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRPButton08")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -159,7 +140,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRPButton09() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRPButton09", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRPButton09")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -169,7 +150,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRPButton10() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRPButton10", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRPButton10")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -179,7 +160,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRPButton11() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRPButton11", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRPButton11")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -189,7 +170,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRPeagle02() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRPeagle02", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRPeagle02")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -199,7 +180,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRPINZ() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRPINZ", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRPINZ")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -209,7 +190,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRPLeft1() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRPLeft1", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRPLeft1")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -219,7 +200,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRPMin() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRPMin", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRPMin")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -229,7 +210,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRPOFF() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRPOFF", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRPOFF")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -239,7 +220,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property DRPRight() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("DRPRight", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DRPRight")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
